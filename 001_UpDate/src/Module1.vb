@@ -1,0 +1,76 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+Module Module1
+
+    Sub main()
+    End Sub
+
+    '配置信息
+    Private Declare Unicode Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringW" _
+        (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+
+    Sub setpeizhi(mokuai As String, mingzi As String, jieguo As String)
+        On Error Resume Next
+        Dim pathall As String = IO.Path.GetDirectoryName(New System.Uri(System.Reflection.Assembly.GetExecutingAssembly.CodeBase).LocalPath)
+        Dim i As Long
+        i = WritePrivateProfileString(mokuai, mingzi, jieguo, pathall + "\配置信息.ini")
+    End Sub
+
+    Private Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" _
+        (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+
+    Function getpeizhi(mokuai As String, mingzi As String) As String
+        Dim i As Long
+        Dim pathall As String = IO.Path.GetDirectoryName(New System.Uri(System.Reflection.Assembly.GetExecutingAssembly.CodeBase).LocalPath)
+        Dim value As String = New String(" "c, 100)
+        Dim defaultvalue As String = ""
+        Dim size As Integer = Len(value)
+        i = GetPrivateProfileString(mokuai, mingzi, defaultvalue, value, size, pathall + "\配置信息.ini")
+        value = Left(value, InStr(value, vbNullChar) - 1) '清除空白的部分
+        Return value
+    End Function
+
+    '结束更新程序
+    Sub updatesw()
+        Try
+            Dim myProcess() As Process
+            myProcess = Process.GetProcessesByName(CType("SldWorks", String)) '获取所有进程
+            Dim pathall As String = IO.Path.GetDirectoryName(New System.Uri(System.Reflection.Assembly.GetExecutingAssembly.CodeBase).LocalPath)
+
+            Dim proc As Process
+            For Each proc In myProcess
+                proc.CloseMainWindow()
+                proc.Kill()
+                proc.Close()
+                proc.Dispose()
+
+            Next
+
+            '从配置文件读取更新后的文件的位置
+            Dim mbmlj As String = getpeizhi("更新", "更新路径")
+            System.Threading.Thread.Sleep(2000)
+
+            If mbmlj <> "" Then
+                '把新位置的dll复制到老位置
+                If File.Exists(mbmlj & "\自制工具.dll") Then
+                    File.Copy(mbmlj & "\自制工具.dll", pathall & "\自制工具.dll", True)
+                    My.Computer.FileSystem.CopyFile(mbmlj & "\自制工具.dll", pathall & "\自制工具.dll", True)
+                End If
+
+
+            End If
+
+
+            If TYWL网络.下载文件("http://updates.example/download?filename=自制工具.dll", pathall & "\自制工具.dll") Then
+                MsgBox("更新完成")
+            Else    '下载失败
+                MsgBox("更新失败")
+            End If
+
+
+        Catch ex As Exception
+            MsgBox("更新失败")
+        End Try
+    End Sub
+End Module

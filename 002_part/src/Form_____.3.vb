@@ -1,0 +1,3 @@
+Partial Public Class form_属性更新
+
+End Class

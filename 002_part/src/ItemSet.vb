@@ -1,0 +1,10 @@
+Partial Friend Class ItemSet
+    Implements IDisposable
+
+    ''' <summary>
+    ''' Entries of the set; a List preserves insertion order and duplicates.
+    ''' </summary>
+    Private _items As List(Of ElementRecord)
+    Private Shared ReadOnly _defaultValue As Integer
+
+End Class

@@ -1,0 +1,10 @@
+Imports SolidWorks.Interop.sldworks
+
+Public Class Utility
+    ''' <summary>
+    ''' Per-instance application and MathUtility references, Nothing until assigned.
+    ''' </summary>
+    Private g_SwApp As SldWorks
+    Private g_MathUtils As MathUtility
+
+End Class

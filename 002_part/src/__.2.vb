@@ -1,0 +1,10 @@
+''' <summary>
+''' Keeps a counter and a Form1 reference for the common-commands form.
+''' </summary>
+Public Class 常用
+
+    Dim n As Integer
+
+    Dim mainForm As Form1
+
+End Class

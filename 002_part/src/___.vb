@@ -1,0 +1,13 @@
+Imports System.Data.SQLite
+
+''' <summary>
+''' Holds a public BOM_窗体 reference, Object-typed values, and a SunnyUI combo box with its current
+''' text.
+''' </summary>
+Public Class 填充列
+    Public 属性窗体A As BOM_窗体
+    Dim _value As Object
+    Dim result As Object
+    Private _comboBox As Sunny.UI.UIComboBox
+    Private _currentText As String
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' With its designer partial this is a Form owning ColorDialog1.
+''' </summary>
+Public Class xiaokongyanse
+
+End Class
