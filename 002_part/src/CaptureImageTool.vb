@@ -60,6 +60,25 @@ Partial Public Class CaptureImageTool
         _dragCursor = Cursors.SizeAll
     End Sub
 
+    ''' <summary>
+    ''' 初始化：窗体无边框置顶覆盖主屏幕，截取屏幕作为背景
+    ''' </summary>
+    Private Sub Init()
+        Dim screenBounds As Rectangle = Screen.PrimaryScreen.Bounds
+        FormBorderStyle = FormBorderStyle.None
+        StartPosition = FormStartPosition.Manual
+        Bounds = screenBounds
+        TopMost = True
+        SaveAsImage = New Bitmap(screenBounds.Width, screenBounds.Height)
+        Using g As Graphics = Graphics.FromImage(SaveAsImage)
+            g.CopyFromScreen(screenBounds.Location, Point.Empty, screenBounds.Size)
+        End Using
+        BackgroundImage = New Bitmap(SaveAsImage)
+        MyBase.BackgroundImage = BackgroundImage
+        _hotPointRectDictionary = New Dictionary(Of ItemState, Rectangle)()
+        _penTrackList = New List(Of Point)()
+    End Sub
+
 #End Region
 
 

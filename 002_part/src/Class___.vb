@@ -2,7 +2,7 @@ Imports SolidWorks.Interop.sldworks
 Imports SolidWorks.Interop.swdocumentmgr
 Imports SolidWorks.Interop.swconst
 
-Public Class 出图
+Partial Public Class 出图
     ''' <summary>
     ''' System.Drawing.Point is a structure, so an unset mPoint reads as (0, 0), not Nothing.
     ''' </summary>

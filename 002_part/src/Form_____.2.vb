@@ -1,4 +1,4 @@
-Public Class 公差标注
+Partial Public Class 公差标注
     ''' <summary>
     ''' Per-form state; each new form starts with False and Nothing.
     ''' </summary>

@@ -7,4 +7,8 @@ Partial Friend Class ItemSet
     Private _items As List(Of ElementRecord)
     Private Shared ReadOnly _defaultValue As Integer
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _items = Nothing
+    End Sub
+
 End Class

@@ -10,7 +10,7 @@ Public Class PropMgr2
     Private m_Feature As Feature
     Private m_Pane As PropertyManagerPage2
     Private m_Cmd As PropMgrCmd
-    Private m_AddinContext As SwAddinContext
+    Private m_AddinContext As SwAddin
     ''' <summary>
     ''' PropMgrHdlr2 keeps m_parent pointing back at this object, so page and handler refer to each
     ''' other.

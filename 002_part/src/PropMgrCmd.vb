@@ -12,7 +12,7 @@ Public Class PropMgrCmd
     Private m_Feature As Feature
     Private m_FeatureData As MacroFeatureData
     Private m_Component As Component2
-    Private m_AddinContext As SwAddinContext
+    Private m_AddinContext As SwAddin
     Private m_InstName As String
     Public m_SpringType As Long
     Public m_DefineType As Long

@@ -19,7 +19,6 @@ Imports iTextSharp.text
 Imports System.Threading.Thread
 Imports SolidWorks.Interop.sldpublished
 Imports Microsoft.Win32
-<ComVisible(True), Guid("ede70f9c-02da-42e2-a5a9-6e7ee68d71f6")>
 Partial Public Class SwAddin
     Implements SolidWorks.Interop.swpublished.SwAddin
 
@@ -100,5 +99,4 @@ Partial Public Class SwAddin
     Private strArray As String()
     Private currentPath As String
 
-    Public Delegate Sub ThreadDelegate()
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Merges with its designer part, which holds the grid and its two columns.
 ''' </summary>
-Public Class UserControl1
+Partial Public Class UserControl1
 
 End Class

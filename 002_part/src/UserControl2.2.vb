@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Merges with its designer part, which declares the grid 数据表1.
 ''' </summary>
-Public Class UserControl2
+Partial Public Class UserControl2
 
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Joins the designer partial: a UserControl holding one DataGridView, 数据表1.
 ''' </summary>
-Public Class UserControl2
+Partial Public Class UserControl2
 
 End Class

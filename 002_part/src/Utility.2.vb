@@ -5,7 +5,7 @@ Imports SolidWorks.Interop.swconst
 ''' <summary>
 ''' Each instance keeps its own application and math utility references.
 ''' </summary>
-Public Class Utility
+Partial Public Class Utility
     Private swApp As SldWorks
     Private geoUtility As MathUtility
 

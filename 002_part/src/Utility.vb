@@ -1,6 +1,6 @@
 Imports SolidWorks.Interop.sldworks
 
-Public Class Utility
+Partial Public Class Utility
     ''' <summary>
     ''' Per-instance application and MathUtility references, Nothing until assigned.
     ''' </summary>

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Keeps a counter and a Form1 reference for the common-commands form.
 ''' </summary>
-Public Class 常用
+Partial Public Class 常用
 
     Dim n As Integer
 

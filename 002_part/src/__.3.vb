@@ -1,4 +1,4 @@
-Public Class 常用
+Partial Public Class 常用
 
     ''' <summary>
     ''' Starts at 0 for each new form; it is an instance field, not Shared.

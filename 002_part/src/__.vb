@@ -7,7 +7,7 @@ Imports SolidWorks.Interop.swconst
 ''' <summary>
 ''' Holds one class-level Point, MF, as its only state.
 ''' </summary>
-Public Class 出图
+Partial Public Class 出图
     Dim MF As Point
 
 End Class

@@ -1,5 +1,5 @@
 ''' <summary>
 ''' Code half of the form whose quality radio buttons are in the Designer partial.
 ''' </summary>
-Public Class 导出Excel
+Partial Public Class 导出Excel
 End Class

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 导出Excel
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Export form code, adding no members to the quality radio buttons and button declared with it.
 ''' </summary>
-Public Class 导出Excel
+Partial Public Class 导出Excel
 
 End Class

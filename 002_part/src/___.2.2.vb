@@ -4,7 +4,7 @@ Imports SolidWorks.Interop.swconst
 Imports NPOI.OpenXmlFormats.Dml
 Imports NPOI.SS.Formula.Functions
 Imports Sunny.UI
-Public Class 填充列
+Partial Public Class 填充列
 
     ''' <summary>
     ''' Public, unlike the other fields, so code outside this class can assign it.

@@ -6,7 +6,7 @@ Imports SolidWorks.Interop.swconst
 ''' Keeps the SolidWorks application, model and selection manager, three Double sizes, and flags for
 ''' the tip window and task pane.
 ''' </summary>
-Public Class 打哨口
+Partial Public Class 打哨口
     ''提示窗口是否已显示
     Dim isTipShow As Boolean
 

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 打哨口
     Inherits System.Windows.Forms.Form
 

@@ -4,8 +4,7 @@ Imports System.Data.SQLite
 ''' Holds a public BOM_窗体 reference, Object-typed values, and a SunnyUI combo box with its current
 ''' text.
 ''' </summary>
-Public Class 填充列
-    Public 属性窗体A As BOM_窗体
+Partial Public Class 填充列
     Dim _value As Object
     Dim result As Object
     Private _comboBox As Sunny.UI.UIComboBox

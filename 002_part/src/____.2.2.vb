@@ -5,7 +5,7 @@ Imports SolidWorks.Interop.swconst
 ''' Keeps all its working state in public fields, so any holder of an instance can read or replace
 ''' it.
 ''' </summary>
-Public Class 删除颜色
+Partial Public Class 删除颜色
     ''' <summary>
     ''' With no As clause this field is Object, so calls on it bind late.
     ''' </summary>

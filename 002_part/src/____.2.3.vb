@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Property confirmation form code, adding no members to its labels, text boxes and button.
 ''' </summary>
-Public Class 属性确认
+Partial Public Class 属性确认
 
 End Class

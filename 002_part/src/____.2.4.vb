@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Code half of the 属性检查 form; its grid and text box are in the Designer partial.
 ''' </summary>
-Public Class 属性检查
+Partial Public Class 属性检查
 
 End Class

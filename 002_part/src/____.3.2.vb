@@ -12,7 +12,7 @@ Imports SolidWorks.Interop.swpublished
 ''' Property window form code: it keeps a Form1 reference, four Boolean flags, a loosely typed
 ''' state, a string list and a path string beside its combo boxes, panel and text box.
 ''' </summary>
-Public Class 属性窗口
+Partial Public Class 属性窗口
 
     Dim mainForm As Form1
 

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 属性窗口
     Inherits System.Windows.Forms.Form
 

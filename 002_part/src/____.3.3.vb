@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Code half of the 属性确认 form; its controls are in the Designer partial.
 ''' </summary>
-Public Class 属性确认
+Partial Public Class 属性确认
 
 End Class

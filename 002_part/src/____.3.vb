@@ -1,4 +1,4 @@
-Public Class 公差标注
+Partial Public Class 公差标注
     ''' <summary>
     ''' isActive starts False and lastSender starts Nothing until assigned.
     ''' </summary>

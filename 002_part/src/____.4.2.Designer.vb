@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class 图号分离
     Inherits System.Windows.Forms.Form
 

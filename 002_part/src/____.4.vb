@@ -2,6 +2,6 @@
 ''' Code side of the form whose designer partial declares the separator and property-name boxes, a
 ''' button and a progress bar.
 ''' </summary>
-Public Class 图号分离
+Partial Public Class 图号分离
 
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Property check form code, declaring no members beyond its label, text box and grid.
 ''' </summary>
-Public Class 属性检查
+Partial Public Class 属性检查
 
 End Class

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 公差标注
     Inherits System.Windows.Forms.Form
 

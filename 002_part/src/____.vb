@@ -48,7 +48,7 @@ Friend Enum Stage As Integer
     Stage5 = 5
 End Enum
 
-Friend Class NativeMethods
+Partial Friend Class NativeMethods
     Public Const DefaultSpacing As Integer = 32
 
     ''' <summary>

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Second property confirmation form code, adding no members to its paired text boxes.
 ''' </summary>
-Public Class 属性确认2
+Partial Public Class 属性确认2
 
 End Class

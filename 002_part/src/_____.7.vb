@@ -4,13 +4,12 @@ Imports SolidWorks.Interop.swconst
 Imports System.Data.SqlClient
 
 
-Public Class 尺寸链标注
+Partial Public Class 尺寸链标注
 
     ''' <summary>
     ''' Dim at class level makes these fields Private to this form.
     ''' </summary>
     Dim swApp As SldWorks
-    Dim swModel As ModelDoc2
     Dim Draw As DrawingDoc
     Dim Sheet As Sheet
     Dim swaaa As Object

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 尺寸链标注
     Inherits System.Windows.Forms.Form
 

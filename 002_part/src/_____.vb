@@ -6,7 +6,7 @@ Imports SolidWorks.Interop.swconst
 ''' Keeps the SolidWorks application, model, drawing and sheet for the chain-dimension form's corner
 ''' options.
 ''' </summary>
-Public Class 尺寸链标注
+Partial Public Class 尺寸链标注
 
     Dim iSwApp As SldWorks
 

@@ -4,7 +4,7 @@ Imports SolidWorks.Interop.sldworks
 ''' Public state for restoring material colours: an application object, three Double dimensions, two
 ''' string arrays, and model and component references.
 ''' </summary>
-Public Class 恢复材料颜色
+Partial Public Class 恢复材料颜色
     Public swApp As Object
 
     Public Dimension1, Dimension2, Dimension3 As Double

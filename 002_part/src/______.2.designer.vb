@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class 删除压缩零件
     Inherits System.Windows.Forms.Form
 

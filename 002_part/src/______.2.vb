@@ -6,6 +6,6 @@ Imports SolidWorks.Interop.sldworks
 ''' Code side of the form whose designer partial declares the parts grid, three buttons and two
 ''' context menus.
 ''' </summary>
-Public Class 删除压缩零件
+Partial Public Class 删除压缩零件
 
 End Class

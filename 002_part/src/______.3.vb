@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Form code that keeps a BodyHelper beside its three buttons.
 ''' </summary>
-Public Class 实体显示测试
+Partial Public Class 实体显示测试
     Dim body As BodyHelper
 End Class

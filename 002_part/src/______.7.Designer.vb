@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 实体显示测试
     Inherits System.Windows.Forms.Form
 

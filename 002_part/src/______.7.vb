@@ -1,4 +1,4 @@
-Public Class 实体显示测试
+Partial Public Class 实体显示测试
 
     ''' <summary>
     ''' Starts as Nothing; this declaration does not create a BodyHelper.

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 不在材料明细表的零件
     Inherits System.Windows.Forms.Form
 

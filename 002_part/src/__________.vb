@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Form with one DataGridView of image and text columns, plus ContextMenuStrip1.
 ''' </summary>
-Public Class 不在材料明细表的零件
+Partial Public Class 不在材料明细表的零件
 
 End Class

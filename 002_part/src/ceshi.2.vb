@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Merges with its designer part, which declares the buttons, pictures and grid.
 ''' </summary>
-Public Class ceshi
+Partial Public Class ceshi
 
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Merges with its designer part, which holds the type and tolerance-band combo boxes.
 ''' </summary>
-Public Class 公差设置
+Partial Public Class 公差设置
 
 End Class

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class form_属性更新
     Inherits System.Windows.Forms.Form
 

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Form with several checkboxes, ComboBox1_单位 and Button1.
 ''' </summary>
-Public Class form_属性更新
+Partial Public Class form_属性更新
 
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The designer part uses this class name and declares ColorDialog1.
 ''' </summary>
-Public Class xiaokongyanse
+Partial Public Class xiaokongyanse
 
 End Class

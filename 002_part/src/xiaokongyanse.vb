@@ -1,6 +1,6 @@
 ''' <summary>
 ''' With its designer partial this is a Form owning ColorDialog1.
 ''' </summary>
-Public Class xiaokongyanse
+Partial Public Class xiaokongyanse
 
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Merges with its designer part, which declares ColorDialog1.
 ''' </summary>
-Public Class yansechuangti
+Partial Public Class yansechuangti
 
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' With its designer partial this is a Form owning ColorDialog1.
 ''' </summary>
-Public Class yansechuangti
+Partial Public Class yansechuangti
 
 End Class
