@@ -4,6 +4,7 @@ Imports System.Runtime.InteropServices
 Module Module1
 
     Sub main()
+        Application.Run(New Form1())
     End Sub
 
     '配置信息
