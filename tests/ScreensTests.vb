@@ -23,4 +23,15 @@ Public Class ScreensTests
             form.Dispose()
         Next
     End Sub
+
+    ''' <summary>
+    ''' CaptureImageTool covers the primary screen, with the screen's capture as its background.
+    ''' </summary>
+    <Fact>
+    Public Sub CaptureImageToolCoversThePrimaryScreenWithItsCapture()
+        Using tool As New CaptureImageTool()
+            Assert.Equal(Screen.PrimaryScreen.Bounds, tool.Bounds)
+            Assert.Equal(Screen.PrimaryScreen.Bounds.Size, tool.BackgroundImage.Size)
+        End Using
+    End Sub
 End Class
