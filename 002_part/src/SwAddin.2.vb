@@ -88,6 +88,27 @@ Partial Public Class SwAddin
     Dim isBusy As Boolean
 
     Private swFrame As IFrame
+
+    ''' <summary>
+    ''' SolidWorks calls this when it loads the add-in: keeps the application and the add-in's cookie.
+    ''' </summary>
+    Public Function ConnectToSW(ByVal ThisSW As Object, ByVal Cookie As Integer) As Boolean Implements SolidWorks.Interop.swpublished.SwAddin.ConnectToSW
+        iSwApp = ThisSW
+        swapp2 = iSwApp
+        addinID = Cookie
+        isConnected = True
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' SolidWorks calls this when it unloads the add-in or closes.
+    ''' </summary>
+    Public Function DisconnectFromSW() As Boolean Implements SolidWorks.Interop.swpublished.SwAddin.DisconnectFromSW
+        iSwApp = Nothing
+        swapp2 = Nothing
+        isConnected = False
+        Return True
+    End Function
 #End Region
 
 #Region "   CommandManager "

@@ -1,5 +1,5 @@
 ' Stand-in for the SolidWorks API (SolidWorks is a CAD system that is not served here): the types
-' that 自制工具 declares, without members, so that the add-in builds and runs outside SolidWorks.
+' that 自制工具 declares, without members, and the two members that the host calls on an add-in.
 Namespace SolidWorks.Interop.sldworks
     Public Class SldWorks
     End Class
@@ -83,6 +83,8 @@ End Namespace
 
 Namespace SolidWorks.Interop.swpublished
     Public Interface SwAddin
+        Function ConnectToSW(ThisSW As Object, Cookie As Integer) As Boolean
+        Function DisconnectFromSW() As Boolean
     End Interface
     Public Interface PropertyManagerPage2Handler6
     End Interface
