@@ -8,8 +8,10 @@ Public Class Form1
 
     Private Sub Form1_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         '显示窗体之后执行
-        Call updatesw()
-
-        Label1.Text = "更新完成"
+        If updatesw() Then
+            Label1.Text = "更新完成"
+        Else
+            Label1.Text = "更新失败"
+        End If
     End Sub
 End Class

@@ -11,14 +11,15 @@ Module Module1
     Private Declare Unicode Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringW" _
         (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
 
-    Sub setpeizhi(mokuai As String, mingzi As String, jieguo As String)
+    Function setpeizhi(mokuai As String, mingzi As String, jieguo As String) As Boolean
         On Error Resume Next
         Dim pathall As String = IO.Path.GetDirectoryName(New System.Uri(System.Reflection.Assembly.GetExecutingAssembly.CodeBase).LocalPath)
         Dim i As Long
         i = WritePrivateProfileString(mokuai, mingzi, jieguo, pathall + "\配置信息.ini")
-    End Sub
+        Return i <> 0 '写入失败返回 False
+    End Function
 
-    Private Declare Ansi Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" _
+    Private Declare Unicode Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringW" _
         (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     Function getpeizhi(mokuai As String, mingzi As String) As String
@@ -32,8 +33,8 @@ Module Module1
         Return value
     End Function
 
-    '结束更新程序
-    Sub updatesw()
+    '结束更新程序；更新成功返回 True
+    Function updatesw() As Boolean
         Try
             Dim myProcess() As Process
             myProcess = Process.GetProcessesByName(CType("SldWorks", String)) '获取所有进程
@@ -63,8 +64,9 @@ Module Module1
             End If
 
 
-            If TYWL网络.下载文件("http://updates.example/download?filename=自制工具.dll", pathall & "\自制工具.dll") Then
+            If TYWL网络.下载文件("https://updates.example/download?filename=自制工具.dll", pathall & "\自制工具.dll") Then
                 MsgBox("更新完成")
+                Return True
             Else    '下载失败
                 MsgBox("更新失败")
             End If
@@ -73,5 +75,6 @@ Module Module1
         Catch ex As Exception
             MsgBox("更新失败")
         End Try
-    End Sub
+        Return False
+    End Function
 End Module

@@ -1,4 +1,4 @@
-' Stand-in for the update server behind http://updates.example (not to be had here).
+' Stand-in for the update server behind updates.example (not to be had here); it answers plain http only.
 ' UpdateServer.exe FOLDER PORT listens on 127.0.0.1:PORT only and answers
 ' GET /download?filename=NAME with the bytes of FOLDER/NAME, 404 when that file is missing.
 ' Requests that come through the http_proxy setting carry the absolute URL in the request line.
