@@ -98,6 +98,7 @@ Partial Public Class CaptureImageTool
 
         path.AddRectangle(DrawHelper.GetRectangle(x, y, w, h))
         path.AddEllipse(_selectRectangle)
+        path.Dispose()
         ' The Bitmap constructor throws when w or h is zero, so the selection must have a
         ' positive width and height before saving.
         Dim bmp As Bitmap = New Bitmap(w, h)

@@ -236,7 +236,7 @@ Friend Module HidNativeMethods
         ''' and HidD_GetFeature.
         ''' </summary>
         Public FeatureReportByteLength As Short
-        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=16)>
+        <MarshalAs(UnmanagedType.ByValArray, SizeConst:=17)>
         Public Reserved2 As Short()
         Public NumberLinkCollectionNodes As Short
         Public NumberInputButtonCaps As Short

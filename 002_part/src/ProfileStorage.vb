@@ -16,7 +16,8 @@ Imports iTextSharp.text.pdf
 ''' Global state for the tool, plus read and write access to INI profile files. The public fields
 ''' are module-level, so every form and routine sees the same Section, KeyName, file path, status
 ''' flags and progress-bar reference. 写值 and 取值 are the only routines here. They pass their
-''' arguments straight to the Windows profile-string functions and suppress any error.
+''' arguments straight to the Windows profile-string functions and suppress any error; 写值 returns
+''' whether the write succeeded.
 ''' </summary>
 Module ProfileStorage
     Public SharedState As Object
@@ -60,9 +61,10 @@ Module ProfileStorage
     ''' </summary>
     Private Declare Unicode Function 读取INI Lib "kernel32" Alias "GetPrivateProfileStringW" (ByVal 块名 As String, ByVal 项名 As String, ByVal 默认内容 As String, ByVal 返回数据 As String, ByVal 数据最大长度 As Integer, ByVal 文件名 As String) As Integer
     ''' <summary>
-    ''' The ANSI entry point. It creates the section or key if needed and writes the value as given.
+    ''' The Unicode entry point, as 读取INI reads. It creates the section or key if needed and writes
+    ''' the value as given.
     ''' </summary>
-    Private Declare Ansi Function 写入INI Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal sSection As String, ByVal sKey As String, ByVal sValue As String, ByVal sFile As String) As Integer
+    Private Declare Unicode Function 写入INI Lib "kernel32" Alias "WritePrivateProfileStringW" (ByVal sSection As String, ByVal sKey As String, ByVal sValue As String, ByVal sFile As String) As Integer
 
     Public Delegate Sub StopHandler()
     Public Delegate Sub StartHandler()
@@ -70,13 +72,12 @@ Module ProfileStorage
     Public Delegate Sub CloseHandler()
 
     ''' <summary>
-    ''' The API's return value is dropped and On Error Resume Next swallows exceptions, so a failed
-    ''' write raises nothing and the caller is not told.
+    ''' On Error Resume Next swallows exceptions; a failed write, or one that raised, returns False.
     ''' </summary>
-    Public Sub 写值(节点名称 As String, 欲写入之项目名 As String, 写入值 As String, 档名 As String)
+    Public Function 写值(节点名称 As String, 欲写入之项目名 As String, 写入值 As String, 档名 As String) As Boolean
         On Error Resume Next
-        写入INI(节点名称, 欲写入之项目名, 写入值, 档名)
-    End Sub
+        Return 写入INI(节点名称, 欲写入之项目名, 写入值, 档名) <> 0
+    End Function
 
     ''' <summary>
     ''' The caller must supply 传回值 as a string with room for 值的长度 characters. The character count

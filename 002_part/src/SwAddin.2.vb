@@ -43,6 +43,7 @@ Partial Public Class SwAddin
         If Not addinkey Is Nothing Then
             ' Deleting then recreating leaves an empty key, dropping any subkeys or values left by
             ' an earlier registration.
+            addinkey.Close()
             hkcu.DeleteSubKeyTree(stKeyname)
         Else
 
