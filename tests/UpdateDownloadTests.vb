@@ -4,7 +4,7 @@ Imports System.Net.Sockets
 
 Public Class UpdateDownloadTests
     ''' <summary>
-    ''' 下载文件 through the stand-in update server, reached as UpDate reaches it (http_proxy):
+    ''' 下载文件 through the stand-in update server (plain http), reached through http_proxy:
     ''' a file the server holds arrives byte for byte; a name it lacks gives False.
     ''' </summary>
     <Fact>
