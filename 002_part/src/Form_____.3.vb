@@ -1,3 +1,0 @@
-Partial Public Class form_属性更新
-
-End Class

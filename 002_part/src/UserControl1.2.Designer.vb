@@ -1,6 +1,0 @@
-Partial Class UserControl1
-    Inherits System.Windows.Forms.UserControl
-
-    'Windows 窗体设计器所必需的
-
-End Class
