@@ -3,9 +3,6 @@ Imports System.Data.OleDb
 Imports SolidWorks.Interop.sldworks
 Imports SolidWorks.Interop.swconst
 
-''' <summary>
-''' The class is 属性窗口 although its files are named 属性窗体; code must use 属性窗口.
-''' </summary>
 Partial Public Class 属性窗口
 
     Private 属性窗体 As Form1
