@@ -32,9 +32,8 @@ Partial Public Class SwAddin
     Private Shared Sub RegisterFunction(ByVal t As Type)
 
         Dim hkcu As RegistryKey = Registry.CurrentUser
-        Dim len As Integer, stKeyname As String
+        Dim stKeyname As String
 
-        len = t.GUID.ToString("B").Length
         ' Format B wraps the GUID in braces, e.g.
         ' CLSID\{ede70f9c-02da-42e2-a5a9-6e7ee68d71f6}\Programmable for this class.
         stKeyname = "CLSID\" & t.GUID.ToString("B") & "\Programmable"
@@ -57,18 +56,15 @@ Partial Public Class SwAddin
 
     <ComUnregisterFunction(), ComVisible(False)>
     Private Shared Sub UnregisterFunction(ByVal t As Type)
-        ' Despite the name, this is HKEY_CURRENT_USER, the same hive that registration writes to.
-        Dim hklm As RegistryKey = Registry.CurrentUser
+        Dim hkcu As RegistryKey = Registry.CurrentUser
         Dim stKeyname As String
-        Dim len As Integer
 
-        len = t.GUID.ToString("B").Length
         stKeyname = "CLSID\" & t.GUID.ToString("B") & _
         "\Programmable"
 
         ' DeleteSubKeyTree throws when the key is absent, so this requires a prior registration.
-        hklm.DeleteSubKeyTree(stKeyname)
-        hklm.Close()
+        hkcu.DeleteSubKeyTree(stKeyname)
+        hkcu.Close()
 
     End Sub
 
