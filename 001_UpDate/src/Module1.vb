@@ -14,21 +14,18 @@ Module Module1
     Function setpeizhi(mokuai As String, mingzi As String, jieguo As String) As Boolean
         On Error Resume Next
         Dim pathall As String = IO.Path.GetDirectoryName(New System.Uri(System.Reflection.Assembly.GetExecutingAssembly.CodeBase).LocalPath)
-        Dim i As Long
-        i = WritePrivateProfileString(mokuai, mingzi, jieguo, pathall + "\配置信息.ini")
-        Return i <> 0 '写入失败返回 False
+        Return WritePrivateProfileString(mokuai, mingzi, jieguo, pathall + "\配置信息.ini") <> 0 '写入失败返回 False
     End Function
 
     Private Declare Unicode Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringW" _
         (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
 
     Function getpeizhi(mokuai As String, mingzi As String) As String
-        Dim i As Long
         Dim pathall As String = IO.Path.GetDirectoryName(New System.Uri(System.Reflection.Assembly.GetExecutingAssembly.CodeBase).LocalPath)
         Dim value As String = New String(" "c, 100)
         Dim defaultvalue As String = ""
         Dim size As Integer = Len(value)
-        i = GetPrivateProfileString(mokuai, mingzi, defaultvalue, value, size, pathall + "\配置信息.ini")
+        GetPrivateProfileString(mokuai, mingzi, defaultvalue, value, size, pathall + "\配置信息.ini")
         value = Left(value, InStr(value, vbNullChar) - 1) '清除空白的部分
         Return value
     End Function
@@ -37,7 +34,7 @@ Module Module1
     Function updatesw() As Boolean
         Try
             Dim myProcess() As Process
-            myProcess = Process.GetProcessesByName(CType("SldWorks", String)) '获取所有进程
+            myProcess = Process.GetProcessesByName("SldWorks") '获取所有进程
             Dim pathall As String = IO.Path.GetDirectoryName(New System.Uri(System.Reflection.Assembly.GetExecutingAssembly.CodeBase).LocalPath)
 
             Dim proc As Process
@@ -50,14 +47,14 @@ Module Module1
             Next
 
             '从配置文件读取更新后的文件的位置
-            Dim mbmlj As String = getpeizhi("更新", "更新路径")
+            Dim 更新路径 As String = getpeizhi("更新", "更新路径")
             System.Threading.Thread.Sleep(2000)
 
-            If mbmlj <> "" Then
+            If 更新路径 <> "" Then
                 '把新位置的dll复制到老位置
-                If File.Exists(mbmlj & "\自制工具.dll") Then
-                    File.Copy(mbmlj & "\自制工具.dll", pathall & "\自制工具.dll", True)
-                    My.Computer.FileSystem.CopyFile(mbmlj & "\自制工具.dll", pathall & "\自制工具.dll", True)
+                If File.Exists(更新路径 & "\自制工具.dll") Then
+                    File.Copy(更新路径 & "\自制工具.dll", pathall & "\自制工具.dll", True)
+                    My.Computer.FileSystem.CopyFile(更新路径 & "\自制工具.dll", pathall & "\自制工具.dll", True)
                 End If
 
 
